@@ -881,9 +881,10 @@ Public Class DIFForm
         ' Receives all 16 input bits in one read. Bits 0 to 7 are the low byte and bits 8 to 15
         ' the high byte; bit n is shown in INBOXn.
         Dim htmp As Integer
-        ' On failure Exit Sub skips the decoding below, so the boxes keep the values from the last
-        ' good read.
+        ' On failure the timer stops, as the device is closed, and Exit Sub skips the decoding
+        ' below, so the boxes keep the values from the last good read.
         If Tusbdif_Word_Read(DevId, htmp) <> 0 Then
+            Timer1.Enabled = False
             MsgBox("DLL関数の実行に失敗しました。デバイスをクローズします。")
             Call Tusbdif_Device_Close(DevId)
             Exit Sub

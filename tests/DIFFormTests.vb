@@ -53,6 +53,15 @@ Public Class DIFFormTests
         Return Panel
     End Function
 
+    ' Lets the panel's timer tick for a while.
+    Private Sub Wait(ByVal milliseconds As Integer)
+        Dim until = Date.Now.AddMilliseconds(milliseconds)
+        Do While Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
     Private Function Lines() As String()
         Return Sent.ToString().Split({Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
     End Function
@@ -110,11 +119,7 @@ Public Class DIFFormTests
     <Fact>
     Public Sub TheBoxesShowTheInputLinesAfterATimerTick()
         Dim form = Start(1, "A5C3")
-        Dim until = Date.Now.AddMilliseconds(600)
-        Do While Date.Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
+        Wait(600)
         Dim boxes = Enumerable.Range(0, 16).Select(Function(n) form.Controls.Find("INBOX" & n, True)(0).Text)
         Assert.Equal("1100001110100101", String.Concat(boxes))
     End Sub
@@ -167,6 +172,12 @@ Public Class DIFFormTests
         File.Delete("tusbdif1.txt")
         form.OUTH0.PerformClick()
         Assert.Contains(Failure, Boxes)
+        ' The next read of the closed board fails once more and stops the timer: no more messages.
+        Wait(1000)
+        Dim shown = Boxes.Count
+        Wait(1000)
+        Assert.Equal(shown, Boxes.Count)
+        Assert.False(form.Timer1.Enabled)
         File.WriteAllText("tusbdif1.txt", "")
         Assert.NotEqual(0S, Tusbdif_Word_Read(1, 0))
     End Sub
