@@ -23,13 +23,13 @@ Partial Class DIFForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Me.GRP1 = New System.Windows.Forms.GroupBox
+        Me.GRP0 = New System.Windows.Forms.GroupBox
         Me.INBOX0 = New System.Windows.Forms.TextBox
         Me.OUTL0 = New System.Windows.Forms.Button
         Me.OUTH0 = New System.Windows.Forms.Button
         Me.OUTRB0 = New System.Windows.Forms.RadioButton
         Me.INRB0 = New System.Windows.Forms.RadioButton
-        Me.GPR1 = New System.Windows.Forms.GroupBox
+        Me.GRP1 = New System.Windows.Forms.GroupBox
         Me.INBOX1 = New System.Windows.Forms.TextBox
         Me.OUTL1 = New System.Windows.Forms.Button
         Me.OUTH1 = New System.Windows.Forms.Button
@@ -120,8 +120,8 @@ Partial Class DIFForm
         Me.OUTRB15 = New System.Windows.Forms.RadioButton
         Me.INRB15 = New System.Windows.Forms.RadioButton
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.GRP0.SuspendLayout()
         Me.GRP1.SuspendLayout()
-        Me.GPR1.SuspendLayout()
         Me.GRP2.SuspendLayout()
         Me.GRP3.SuspendLayout()
         Me.GRP4.SuspendLayout()
@@ -138,19 +138,19 @@ Partial Class DIFForm
         Me.GRP15.SuspendLayout()
         Me.SuspendLayout()
         '
-        'GRP1
+        'GRP0
         '
-        Me.GRP1.Controls.Add(Me.INBOX0)
-        Me.GRP1.Controls.Add(Me.OUTL0)
-        Me.GRP1.Controls.Add(Me.OUTH0)
-        Me.GRP1.Controls.Add(Me.OUTRB0)
-        Me.GRP1.Controls.Add(Me.INRB0)
-        Me.GRP1.Location = New System.Drawing.Point(12, 12)
-        Me.GRP1.Name = "GRP1"
-        Me.GRP1.Size = New System.Drawing.Size(82, 118)
-        Me.GRP1.TabIndex = 0
-        Me.GRP1.TabStop = False
-        Me.GRP1.Text = "bit0"
+        Me.GRP0.Controls.Add(Me.INBOX0)
+        Me.GRP0.Controls.Add(Me.OUTL0)
+        Me.GRP0.Controls.Add(Me.OUTH0)
+        Me.GRP0.Controls.Add(Me.OUTRB0)
+        Me.GRP0.Controls.Add(Me.INRB0)
+        Me.GRP0.Location = New System.Drawing.Point(12, 12)
+        Me.GRP0.Name = "GRP0"
+        Me.GRP0.Size = New System.Drawing.Size(82, 118)
+        Me.GRP0.TabIndex = 0
+        Me.GRP0.TabStop = False
+        Me.GRP0.Text = "bit0"
         '
         'INBOX0
         '
@@ -202,19 +202,19 @@ Partial Class DIFForm
         Me.INRB0.Text = "INPUT"
         Me.INRB0.UseVisualStyleBackColor = True
         '
-        'GPR1
+        'GRP1
         '
-        Me.GPR1.Controls.Add(Me.INBOX1)
-        Me.GPR1.Controls.Add(Me.OUTL1)
-        Me.GPR1.Controls.Add(Me.OUTH1)
-        Me.GPR1.Controls.Add(Me.OUTRB1)
-        Me.GPR1.Controls.Add(Me.INRB1)
-        Me.GPR1.Location = New System.Drawing.Point(100, 12)
-        Me.GPR1.Name = "GPR1"
-        Me.GPR1.Size = New System.Drawing.Size(82, 118)
-        Me.GPR1.TabIndex = 1
-        Me.GPR1.TabStop = False
-        Me.GPR1.Text = "bit1"
+        Me.GRP1.Controls.Add(Me.INBOX1)
+        Me.GRP1.Controls.Add(Me.OUTL1)
+        Me.GRP1.Controls.Add(Me.OUTH1)
+        Me.GRP1.Controls.Add(Me.OUTRB1)
+        Me.GRP1.Controls.Add(Me.INRB1)
+        Me.GRP1.Location = New System.Drawing.Point(100, 12)
+        Me.GRP1.Name = "GRP1"
+        Me.GRP1.Size = New System.Drawing.Size(82, 118)
+        Me.GRP1.TabIndex = 1
+        Me.GRP1.TabStop = False
+        Me.GRP1.Text = "bit1"
         '
         'INBOX1
         '
@@ -1167,14 +1167,14 @@ Partial Class DIFForm
         Me.Controls.Add(Me.GRP4)
         Me.Controls.Add(Me.GRP3)
         Me.Controls.Add(Me.GRP2)
-        Me.Controls.Add(Me.GPR1)
         Me.Controls.Add(Me.GRP1)
+        Me.Controls.Add(Me.GRP0)
         Me.Name = "DIFForm"
         Me.Text = "TUSB-16DIF"
+        Me.GRP0.ResumeLayout(False)
+        Me.GRP0.PerformLayout()
         Me.GRP1.ResumeLayout(False)
         Me.GRP1.PerformLayout()
-        Me.GPR1.ResumeLayout(False)
-        Me.GPR1.PerformLayout()
         Me.GRP2.ResumeLayout(False)
         Me.GRP2.PerformLayout()
         Me.GRP3.ResumeLayout(False)
@@ -1206,13 +1206,13 @@ Partial Class DIFForm
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents GRP1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GRP0 As System.Windows.Forms.GroupBox
     Friend WithEvents INRB0 As System.Windows.Forms.RadioButton
     Friend WithEvents OUTRB0 As System.Windows.Forms.RadioButton
     Friend WithEvents INBOX0 As System.Windows.Forms.TextBox
     Friend WithEvents OUTL0 As System.Windows.Forms.Button
     Friend WithEvents OUTH0 As System.Windows.Forms.Button
-    Friend WithEvents GPR1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GRP1 As System.Windows.Forms.GroupBox
     Friend WithEvents INBOX1 As System.Windows.Forms.TextBox
     Friend WithEvents OUTL1 As System.Windows.Forms.Button
     Friend WithEvents OUTH1 As System.Windows.Forms.Button
